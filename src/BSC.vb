@@ -135,7 +135,7 @@ Public Class BSC
             txtAVG.Text = "N/A"
 
         Catch ex As OverflowException
-            txtERA.Text = "Overflow"
+            txtAVG.Text = "Overflow"
         End Try
     End Sub
 
@@ -194,7 +194,7 @@ Public Class BSC
             txtSLG.Text = "N/A"
 
         Catch ex As OverflowException
-            txtERA.Text = "Overflow"
+            txtSLG.Text = "Overflow"
         End Try
     End Sub
 
@@ -291,7 +291,7 @@ Public Class BSC
             txtTB.Text = "N/A"
 
         Catch ex As OverflowException
-            txtERA.Text = "Overflow"
+            txtTB.Text = "Overflow"
         End Try
     End Sub
     ''' <summary>
@@ -354,7 +354,7 @@ Public Class BSC
             txtPCT.Text = "N/A"
 
         Catch ex As OverflowException
-            txtERA.Text = "Overflow"
+            txtPCT.Text = "Overflow"
         End Try
     End Sub
     ''' <summary>

@@ -1,12 +1,12 @@
 Public Class Magnifier
 
-    Public Declare Function BitBlt Lib "gdi32" (ByVal hDestDC As Int32, ByVal x As Int32, ByVal y As Int32, _
-        ByVal nWidth As Int32, ByVal nHeight As Int32, ByVal hSrcDC As Int32, ByVal xSrc As Int32, _
+    Public Declare Function BitBlt Lib "gdi32" (ByVal hDestDC As IntPtr, ByVal x As Int32, ByVal y As Int32, _
+        ByVal nWidth As Int32, ByVal nHeight As Int32, ByVal hSrcDC As IntPtr, ByVal xSrc As Int32, _
         ByVal ySrc As Int32, ByVal dwRop As Int32) As Int32
 
     Public Declare Function GetDesktopWindow Lib "user32" () As IntPtr
     Public Declare Function GetDC Lib "user32.dll" (ByVal hWnd As IntPtr) As IntPtr ' Screen DC
-    Public Declare Function ReleaseDC Lib "user32" (ByVal hwnd As Int32, ByVal hdc As Int32) As Int32
+    Public Declare Function ReleaseDC Lib "user32" (ByVal hwnd As IntPtr, ByVal hdc As IntPtr) As Int32
 
 
     Public Const BLACKNESS As Integer = 66
@@ -108,16 +108,16 @@ Public Class Magnifier
         Dim deskhdc As IntPtr = GetDC(deskhwnd)
         BackFromVB = BmpGraphics.GetHdc
         ' CAPTUREBLT also captures layered windows.
-        BitBlt(BackFromVB.ToInt32, 0, 0, BmpWidth, BmpHeight, deskhdc.ToInt32, CInt(Cursor.Position.X - xoff), CInt(Cursor.Position.Y - yoff), SRCCOPY Or CAPTUREBLT Or NOMIRRORBITMAP)
+        BitBlt(BackFromVB, 0, 0, BmpWidth, BmpHeight, deskhdc, CInt(Cursor.Position.X - xoff), CInt(Cursor.Position.Y - yoff), SRCCOPY Or CAPTUREBLT Or NOMIRRORBITMAP)
 
         ' Inverts the captured pixels in place, with the bitmap DC as both source and destination.
         ' This has to happen before ReleaseHdc.
         If itmInvertColors.Checked = True Then
-            BitBlt(BackFromVB.ToInt32, 0, 0, BmpWidth, BmpHeight, BackFromVB.ToInt32, 0, 0, NOTSRCCOPY)
+            BitBlt(BackFromVB, 0, 0, BmpWidth, BmpHeight, BackFromVB, 0, 0, NOTSRCCOPY)
         End If
 
         ' GetDC runs on every tick, so the screen DC is released each time.
-        ReleaseDC(deskhwnd.ToInt32, deskhdc.ToInt32)
+        ReleaseDC(deskhwnd, deskhdc)
         ' The bitmap cannot be drawn by GDI+ until its HDC is released, so this must come before
         ' DrawImage.
         BmpGraphics.ReleaseHdc(BackFromVB)

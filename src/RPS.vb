@@ -145,7 +145,7 @@ Public Class RPS
         End If
     End Sub
 
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         ' Counts are blanked rather than set to "0"; the increments still work because of Val.
         TextBox1.Text = ""
         TextBox2.Text = ""
