@@ -36,9 +36,16 @@ Public MustInherit Class FormTest
         Return CType(form.Controls.Find(name, True).Single(), T)
     End Function
 
-    ''' <summary>Labels have no PerformClick, so their Click is raised as a mouse click raises it.</summary>
+    ''' <summary>
+    ''' Raises an event as a mouse click raises it, for what has no PerformClick: a label's Click, a
+    ''' status strip's ItemClicked.
+    ''' </summary>
+    Protected Shared Sub Raise(ByVal target As Control, ByVal onEvent As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {args})
+    End Sub
+
     Protected Shared Sub ClickLabel(ByVal label As Label)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(label, {EventArgs.Empty})
+        Raise(label, "OnClick", EventArgs.Empty)
     End Sub
 
     Protected Shared Function Opened(Of T As Form)() As List(Of T)
