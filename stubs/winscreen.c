@@ -45,14 +45,13 @@ extern int GdipBitmapUnlockBits(void *, BitmapData *);
 static Display *display;
 static BitBltFunction gdiplus_bitblt;
 
-static int gdiplus_copy(HDC dest, int x, int y, int width, int height, HDC src, int x_src, int y_src,
-                        unsigned int rop)
+static int gdiplus_copy(HDC dest, int x, int y, int width, int height, HDC src, int x_src, int y_src)
 {
     if (!gdiplus_bitblt) {
         void *gdiplus = dlopen("libgdiplus.so.0", RTLD_LAZY);
         gdiplus_bitblt = gdiplus ? (BitBltFunction)dlsym(gdiplus, "BitBlt") : NULL;
     }
-    return gdiplus_bitblt && gdiplus_bitblt(dest, x, y, width, height, src, x_src, y_src, rop);
+    return gdiplus_bitblt && gdiplus_bitblt(dest, x, y, width, height, src, x_src, y_src, SRCCOPY);
 }
 
 HWND GetDesktopWindow(void)
@@ -91,7 +90,7 @@ static int invert_copy(HDC dest, int x, int y, int width, int height, HDC src, i
     if (GdipCreateBitmapFromScan0(width, height, 0, PIXEL_FORMAT_32BPP_ARGB, NULL, &bitmap) != 0)
         return 0;
     if (GdipGetImageGraphicsContext(bitmap, &scratch) == 0
-            && gdiplus_copy(scratch, 0, 0, width, height, src, x_src, y_src, SRCCOPY)) {
+            && gdiplus_copy(scratch, 0, 0, width, height, src, x_src, y_src)) {
         memset(&data, 0, sizeof data);
         if (GdipBitmapLockBits(bitmap, &rect, LOCK_READ_WRITE, PIXEL_FORMAT_32BPP_ARGB, &data) == 0) {
             for (int row = 0; row < height; row++) {
@@ -103,7 +102,7 @@ static int invert_copy(HDC dest, int x, int y, int width, int height, HDC src, i
             GdipDeleteGraphics(scratch);
             scratch = NULL;
             if (GdipGetImageGraphicsContext(bitmap, &scratch) == 0)
-                ok = gdiplus_copy(dest, x, y, width, height, scratch, 0, 0, SRCCOPY);
+                ok = gdiplus_copy(dest, x, y, width, height, scratch, 0, 0);
         }
     }
     if (scratch)
@@ -116,7 +115,7 @@ int BitBlt(HDC dest, int x, int y, int width, int height, HDC src, int x_src, in
 {
     switch (rop & ROP_MASK) {
     case SRCCOPY:
-        return gdiplus_copy(dest, x, y, width, height, src, x_src, y_src, SRCCOPY);
+        return gdiplus_copy(dest, x, y, width, height, src, x_src, y_src);
     case NOTSRCCOPY:
         return invert_copy(dest, x, y, width, height, src, x_src, y_src);
     default:

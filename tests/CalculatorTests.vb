@@ -10,9 +10,10 @@ Public Class CalculatorTests
     ''' <summary>Selects the tab, fills its boxes in order, clicks its button; returns the messages.</summary>
     Private Function Calculate(ByVal tab As String, ByVal button As String, ByVal boxes As String, ByVal values As String) As List(Of String)
         Find(Of TabControl)(main, "tabMain").SelectedTab = Find(Of TabPage)(main, tab)
+        Dim names As String() = boxes.Split(","c)
         Dim texts As String() = values.Split(","c)
         For i As Integer = 0 To texts.Length - 1
-            Find(Of TextBox)(main, boxes.Split(","c)(i)).Text = texts(i)
+            Find(Of TextBox)(main, names(i)).Text = texts(i)
         Next
         Return Answering(Sub() Find(Of Button)(main, button).PerformClick())
     End Function
