@@ -31,8 +31,7 @@ Public Class BSC
 
             End If
 
-        Catch ex As OverflowException
-        Catch ex As InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             ' The highlight stays until the box gets focus again, when its GotFocus handler
             ' restores the default colors.
             txtRunsAllowed.BackColor = Color.OrangeRed
@@ -53,8 +52,7 @@ Public Class BSC
 
             End If
 
-        Catch ex As OverflowException
-        Catch ex As InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             txtInningsPitched.BackColor = Color.OrangeRed
             txtInningsPitched.ForeColor = Color.White
             MessageBox.Show("Enter Numbers Only", "Input Error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -76,6 +74,9 @@ Public Class BSC
             txtERA.Text = "N/A"
         Catch ex As DivideByZeroException
             txtERA.Text = "N/A"
+
+        Catch ex As OverflowException
+            txtERA.Text = "Overflow"
         End Try
     End Sub
 
@@ -98,7 +99,7 @@ Public Class BSC
                 TotalHits = txtTotalHits.Text
 
             End If
-        Catch ex As InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             txtTotalHits.BackColor = Color.OrangeRed
             txtTotalHits.ForeColor = Color.White
             MessageBox.Show("Enter Numbers Only", "Input Error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -114,7 +115,7 @@ Public Class BSC
                 OfficialatBats = txtOfficialatBats.Text
 
             End If
-        Catch ex As InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             txtOfficialatBats.BackColor = Color.OrangeRed
             txtOfficialatBats.ForeColor = Color.White
             MessageBox.Show("Enter Numbers Only", "Input Error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -158,7 +159,7 @@ Public Class BSC
                 TotalBases = txtTotalBases.Text
 
             End If
-        Catch ex As InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             txtTotalBases.BackColor = Color.OrangeRed
             txtTotalBases.ForeColor = Color.White
             MessageBox.Show("Enter Numbers Only", "Input Error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -174,7 +175,7 @@ Public Class BSC
                 OfficialatBats = txtOfficialatBats2.Text
 
             End If
-        Catch ex As InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             txtOfficialatBats2.BackColor = Color.OrangeRed
             txtOfficialatBats2.ForeColor = Color.White
             MessageBox.Show("Enter Numbers Only", "Input Error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -217,7 +218,7 @@ Public Class BSC
                 Dim Singles As Decimal = txtSingle.Text
 
             End If
-        Catch ex As InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             txtSingle.BackColor = Color.OrangeRed
             txtSingle.ForeColor = Color.White
             MessageBox.Show("Enter Numbers Only", "Input Error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -234,7 +235,7 @@ Public Class BSC
                 Dim Doubles As Decimal = txtDouble.Text
 
             End If
-        Catch ex As InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             txtDouble.BackColor = Color.OrangeRed
             txtDouble.ForeColor = Color.White
             MessageBox.Show("Enter Numbers Only", "Input Error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -250,7 +251,7 @@ Public Class BSC
                 Dim Triples As Decimal = txtTriple.Text
 
             End If
-        Catch ex As InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             txtTriple.BackColor = Color.OrangeRed
             txtTriple.ForeColor = Color.White
             MessageBox.Show("Enter Numbers Only", "Input Error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -267,7 +268,7 @@ Public Class BSC
                 Dim HomeRuns As Decimal = txtHomeRuns.Text
 
             End If
-        Catch ex As InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             txtHomeRuns.BackColor = Color.OrangeRed
             txtHomeRuns.ForeColor = Color.White
             MessageBox.Show("Enter Numbers Only", "Input Error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -315,7 +316,7 @@ Public Class BSC
             Else
                 Won = txtWon.Text
             End If
-        Catch ex As InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             txtWon.BackColor = Color.OrangeRed
             txtWon.ForeColor = Color.White
             MessageBox.Show("Enter Numbers Only", "Input Error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -333,7 +334,7 @@ Public Class BSC
             Else
                 Lost = txtLost.Text
             End If
-        Catch ex As InvalidCastException
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
             txtLost.BackColor = Color.OrangeRed
             txtLost.ForeColor = Color.White
             MessageBox.Show("Enter Numbers Only", "Input Error!", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -83,7 +83,7 @@ Public Class Magnifier
         Dim ClipWidth As Single = (ZoomFactor * (Me.Width - vsbMagnifier.Width))
         Dim ClipHeight As Single = (ZoomFactor * (Me.Height - stbMagnifier.Height))
 
-        stbMagnifier.Text = ("Zoom Factor : " & 100 - vsbMagnifier.Value & " X")
+        stbMagnifier.Text = ("Zoom Factor : " & Math.Round(100 / vsbMagnifier.Value, 1) & " X")
         ' Half the clip size is subtracted from the pointer position so the sampled area is
         ' centred on the pointer.
         Dim xoff As Single = ClipWidth \ 2

@@ -38,7 +38,7 @@ Public Class MagnifierTests
         Dim modes As Menu.MenuItemCollection = magnifier.Menu.MenuItems(0).MenuItems
 
         AssertNear(Patch, View(magnifier))
-        Assert.Equal("Zoom Factor : 50 X", Find(Of StatusBar)(magnifier, "stbMagnifier").Text)
+        Assert.Equal("Zoom Factor : 2 X", Find(Of StatusBar)(magnifier, "stbMagnifier").Text)
 
         modes(2).PerformClick()
         Assert.Equal({False, False, True}, {modes(0).Checked, modes(1).Checked, modes(2).Checked})
