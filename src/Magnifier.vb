@@ -74,8 +74,6 @@ Public Class Magnifier
     Private Sub RepaintMagnifier()
         Dim DestGraphics As Graphics = CreateGraphics()
         Dim BackFromVB As System.IntPtr
-        Dim ScreenWidth As Integer = Screen.PrimaryScreen.Bounds.Width
-        Dim ScreenHeight As Integer = Screen.PrimaryScreen.Bounds.Height
         ' The scrollbar value (minimum 1, default 50) sets how much of the bitmap is sampled. At
         ' 50 the clip is half the bitmap size, so each screen pixel is drawn twice as wide. Lower
         ' values magnify more.
